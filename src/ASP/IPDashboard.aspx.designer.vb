@@ -107,7 +107,7 @@ Public Class ip_ipdashboard_aspx
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlLink
         __ctrl7 = Me.__BuildControl__control7
         __parser1.AddParsedSubObject(__ctrl7)
-        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(0, 272052, True))
+        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(661, 4962, True))
         Return __ctrl
     End Function
 
@@ -372,15 +372,15 @@ Public Class ip_ipdashboard_aspx
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlForm = __ctrl
         __parser1 = __ctrl
         __ctrl1.ID = "form1"
-        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(272052, 577, True))
+        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5674, 380, True))
         Dim __ctrl17 As System.Web.UI.HtmlControls.HtmlSelect
         __ctrl17 = Me.__BuildControlcmbBOR
         __parser1.AddParsedSubObject(__ctrl17)
-        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(272629, 570, True))
+        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6401, 172, True))
         Dim __ctrl18 As System.Web.UI.HtmlControls.HtmlSelect
         __ctrl18 = Me.__BuildControlcmbIP
         __parser1.AddParsedSubObject(__ctrl18)
-        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(273199, 480, True))
+        __parser1.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6919, 198, True))
         Dim __ctrl19 As System.Web.UI.WebControls.DropDownList
         __ctrl19 = Me.__BuildControlDdlHospital
         __parser1.AddParsedSubObject(__ctrl19)
