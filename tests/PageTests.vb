@@ -3,8 +3,8 @@ Imports System.Text.RegularExpressions
 Imports Xunit
 
 ''' <summary>
-''' Asks the site that ./site test started on 127.0.0.1:8080 for the IP Dashboard page over HTTP, as a
-''' browser would.
+''' Asks the site that ./site test started on 127.0.0.1:8080 for the IP Dashboard page and its
+''' script library, over HTTP, as a browser would.
 ''' </summary>
 Public Class PageTests
 
@@ -62,5 +62,14 @@ Public Class PageTests
         Assert.Equal("Weekly", SelectedText(posted, "cmbIP"))
         Assert.Equal("39", FieldValue(posted, "hdhocod"))
         Assert.Equal("", FieldValue(posted, "hdcounter"))
+    End Sub
+
+    <Fact>
+    Public Sub ServesJQueryAsThePagesScriptLibrary()
+        Dim response As HttpResponseMessage = Client.GetAsync(Site & "/js/JQueryUI.js?v1.0").Result
+        Dim script As String = response.Content.ReadAsStringAsync().Result
+
+        Assert.True(response.IsSuccessStatusCode)
+        Assert.StartsWith("/*! jQuery v1.10.2 ", script)
     End Sub
 End Class
