@@ -32,12 +32,9 @@ Public Class ip_ipdashboard_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control3() As System.Web.UI.HtmlControls.HtmlMeta
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlMeta
-        Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlMeta
         __ctrl = New System.Web.UI.HtmlControls.HtmlMeta
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlMeta = __ctrl
-        __ctrl2 = __ctrl
-        __ctrl1.Content = "width=device-width, initial-scale=1.0, maximum-scale=1.0, user-scalable=0"
-        __ctrl2.Name = "viewport"
+        __ctrl.Content = "width=device-width, initial-scale=1.0, maximum-scale=1.0, user-scalable=0"
+        __ctrl.Name = "viewport"
         Return __ctrl
     End Function
 
@@ -114,24 +111,18 @@ Public Class ip_ipdashboard_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control8() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
-        Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl2 = __ctrl
-        __ctrl1.Value = "W"
-        __ctrl2.Text = "Weekly"
+        __ctrl.Value = "W"
+        __ctrl.Text = "Weekly"
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control9() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
-        Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl2 = __ctrl
-        __ctrl1.Value = "M"
-        __ctrl2.Text = "Monthly"
+        __ctrl.Value = "M"
+        __ctrl.Text = "Monthly"
         Return __ctrl
     End Function
 
@@ -139,10 +130,9 @@ Public Class ip_ipdashboard_aspx
     Private Function __BuildControl__control10() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl1.Value = "Y"
-        __ctrl1.Selected = True
-        __ctrl1.Text = "Yearly"
+        __ctrl.Value = "Y"
+        __ctrl.Selected = True
+        __ctrl.Text = "Yearly"
         Return __ctrl
     End Function
 
@@ -153,10 +143,9 @@ Public Class ip_ipdashboard_aspx
         Dim __parser2 As System.Web.UI.IParserAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlSelect
         Me.cmbBOR = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlSelect = __ctrl
         __parser1 = __ctrl
         __parser2 = __ctrl
-        __ctrl1.ID = "cmbBOR"
+        __ctrl.ID = "cmbBOR"
         __parser1.SetAttribute("style", "margin-left:10%; background-color:rgb(116, 195, 239); border:1px solid #FFFFFF")
         Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl2 = Me.__BuildControl__control8
@@ -173,24 +162,18 @@ Public Class ip_ipdashboard_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control11() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
-        Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl2 = __ctrl
-        __ctrl1.Value = "W"
-        __ctrl2.Text = "Weekly"
+        __ctrl.Value = "W"
+        __ctrl.Text = "Weekly"
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control12() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
-        Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl2 = __ctrl
-        __ctrl1.Value = "M"
-        __ctrl2.Text = "Monthly"
+        __ctrl.Value = "M"
+        __ctrl.Text = "Monthly"
         Return __ctrl
     End Function
 
@@ -198,10 +181,9 @@ Public Class ip_ipdashboard_aspx
     Private Function __BuildControl__control13() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl1.Value = "Y"
-        __ctrl1.Selected = True
-        __ctrl1.Text = "Yearly"
+        __ctrl.Value = "Y"
+        __ctrl.Selected = True
+        __ctrl.Text = "Yearly"
         Return __ctrl
     End Function
 
@@ -212,10 +194,9 @@ Public Class ip_ipdashboard_aspx
         Dim __parser2 As System.Web.UI.IParserAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlSelect
         Me.cmbIP = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlSelect = __ctrl
         __parser1 = __ctrl
         __parser2 = __ctrl
-        __ctrl1.ID = "cmbIP"
+        __ctrl.ID = "cmbIP"
         __parser1.SetAttribute("style", "margin-left:10%; background-color:rgb(116, 195, 239); border:1px solid #FFFFFF")
         Dim __ctrl2 As System.Web.UI.WebControls.ListItem
         __ctrl2 = Me.__BuildControl__control11
@@ -233,8 +214,7 @@ Public Class ip_ipdashboard_aspx
     Private Function __BuildControl__control15() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl1.Text = "--Select--"
+        __ctrl.Text = "--Select--"
         Return __ctrl
     End Function
 
@@ -251,12 +231,11 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.WebControls.DropDownList
         Me.DdlHospital = __ctrl
-        Dim __ctrl1 As System.Web.UI.WebControls.DropDownList = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "DdlHospital"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DdlHospital"
         __parser1.SetAttribute("class", "chooseCombo")
-        __ctrl1.Width = New System.Web.UI.WebControls.Unit(181.0R, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(181.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control14(__ctrl.Items)
         Return __ctrl
     End Function
@@ -265,8 +244,7 @@ Public Class ip_ipdashboard_aspx
     Private Function __BuildControl__control17() As System.Web.UI.WebControls.ListItem
         Dim __ctrl As System.Web.UI.WebControls.ListItem
         __ctrl = New System.Web.UI.WebControls.ListItem
-        Dim __ctrl1 As System.Web.UI.WebControls.ListItem = __ctrl
-        __ctrl1.Text = "--Select--"
+        __ctrl.Text = "--Select--"
         Return __ctrl
     End Function
 
@@ -283,12 +261,11 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.WebControls.DropDownList
         Me.DdlCounter = __ctrl
-        Dim __ctrl1 As System.Web.UI.WebControls.DropDownList = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "DdlCounter"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "DdlCounter"
         __parser1.SetAttribute("class", "chooseCombo")
-        __ctrl1.Width = New System.Web.UI.WebControls.Unit(181.0R, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(181.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control16(__ctrl.Items)
         Return __ctrl
     End Function
@@ -299,11 +276,10 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
         Me.hdhocod = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ID = "hdhocod"
+        __ctrl.ID = "hdhocod"
         __parser1.SetAttribute("type", "hidden")
-        __ctrl1.Value = ""
+        __ctrl.Value = ""
         Return __ctrl
     End Function
 
@@ -313,11 +289,10 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
         Me.hdcounter = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ID = "hdcounter"
+        __ctrl.ID = "hdcounter"
         __parser1.SetAttribute("type", "hidden")
-        __ctrl1.Value = ""
+        __ctrl.Value = ""
         Return __ctrl
     End Function
 
@@ -327,11 +302,10 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
         Me.hdblcode = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ID = "hdblcode"
+        __ctrl.ID = "hdblcode"
         __parser1.SetAttribute("type", "hidden")
-        __ctrl1.Value = ""
+        __ctrl.Value = ""
         Return __ctrl
     End Function
 
@@ -341,11 +315,10 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
         Me.hdopdcode = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ID = "hdopdcode"
+        __ctrl.ID = "hdopdcode"
         __parser1.SetAttribute("type", "hidden")
-        __ctrl1.Value = ""
+        __ctrl.Value = ""
         Return __ctrl
     End Function
 
@@ -355,11 +328,10 @@ Public Class ip_ipdashboard_aspx
         Dim __parser1 As System.Web.UI.IAttributeAccessor
         __ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
         Me.hdoutletname = __ctrl
-        Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden = __ctrl
         __parser1 = __ctrl
-        __ctrl1.ID = "hdoutletname"
+        __ctrl.ID = "hdoutletname"
         __parser1.SetAttribute("type", "hidden")
-        __ctrl1.Value = ""
+        __ctrl.Value = ""
         Return __ctrl
     End Function
 
